@@ -41,7 +41,7 @@ Public Class LoadTests
     <InlineData(150.0, "B+")>
     <InlineData(76.5, "B")>
     <InlineData(76.0, "C")>
-    Public Sub BandEdgesBelongToTheBetterBandOnlyAbove051(ByVal reference As Double, ByVal band As String)
+    Public Sub BandEdgesAreStrictAt051AndInclusiveAt1(ByVal reference As Double, ByVal band As String)
         Using form = Program.Start()
             Program.Open(form, ProjectFiles.Write(reference))
             Assert.Equal(band, form.kWhEpcLabelTextBox.Text)
