@@ -1,5 +1,3 @@
-Imports System
-
 ''' <summary>
 ''' Primary-energy factor of each fuel, indexed by the fuel-type code of the project file. Slot 0
 ''' is never filled.

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Patch
-
 ''' <summary>
 ''' Drives the program as a user would: starts it through its own application class, and clicks
 ''' its buttons, answering each dialog that a click opens.
@@ -36,7 +33,7 @@ Friend Class Program
                 Sub()
                     For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If dialog Is window OrElse Not dialog.Visible Then Continue For
-                        Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                        Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                         If text IsNot Nothing Then messages.Add(text.GetValue(dialog))
                         CType(dialog.AcceptButton, Button).PerformClick()
                     Next

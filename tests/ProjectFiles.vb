@@ -36,7 +36,7 @@ Friend Module ProjectFiles
     Private Function Block(ByVal name As String, ByVal area As Double, ByVal heating As Double) As String
         Return name & " = HVAC-SYSTEM" & vbCrLf & "   AREA = " & area & vbCrLf &
                "   TYPE = X" & vbCrLf & "   A = 1" & vbCrLf & "   B = 1" & vbCrLf & "   C = 1" & vbCrLf & "   D = 1" & vbCrLf &
-               "   KWH/M2-HEAT = " & heating & vbCrLf & "   .." & vbCrLf
+               "   KWH/M2-HEAT = " & heating & vbCrLf
     End Function
 
     Private Sub Insert(ByVal connection As SqliteConnection, ByVal table As String, ByVal ParamArray values() As Object)

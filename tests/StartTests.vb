@@ -1,5 +1,3 @@
-Imports Patch
-
 Public Class StartTests
 
     ''' <summary>
