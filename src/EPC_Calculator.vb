@@ -123,11 +123,11 @@ Public Class EPC_Calculator
             Me.PlotTextBox.Text = reader.Item(10).ToString
 
         End If
+        reader.Close()
+        con.Close()
         ' CInt rounds half to even. So the stated total is the sum of the two rounded parts, and
         ' it can differ by one from the rounded true sum.
         Me.NotesTextBox.Text = "The total annual consumption of primary energy in the building is:" + (CInt(double.Parse(kWhActualTextBox.Text)) + CInt(double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "The energy consumption of conventional energy sources is: " + CInt(double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "and RES is:" + CInt(double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr"
-        reader.Close()
-        con.Close()
         ' Export becomes available only after a complete load, because both reports parse these
         ' text boxes.
         ExportReportButton.Enabled = True
@@ -156,7 +156,11 @@ Public Class EPC_Calculator
                     Dim line As String
                     line = sr.ReadLine()
                     ' These codes are turned into Greek letters, so that names stored this way in
-                    ' the file can match the database NAME.
+                    ' the file can match the database NAME. The accented letters go first, so that
+                    ' &65 is read as ώ before the χ line below can take the same code.
+                    line = line.Replace("&58", "ά").Replace("&59", "έ").Replace("&60", "ή")
+                    line = line.Replace("&61", "ί").Replace("&63", "ό").Replace("&64", "ύ").Replace("&65", "ώ")
+
                     line = line.Replace("&00", "α").Replace("&01", "β").Replace("&02", "γ")
                     line = line.Replace("&03", "δ").Replace("&04", "ε").Replace("&05", "ζ")
                     line = line.Replace("&06", "η").Replace("&07", "θ").Replace("&08", "ι")
@@ -174,9 +178,6 @@ Public Class EPC_Calculator
                     line = line.Replace("&39", "Π").Replace("&40", "Ρ").Replace("&41", "Σ")
                     line = line.Replace("&42", "Τ").Replace("&43", "Υ").Replace("&44", "Φ")
                     line = line.Replace("&45", "Χ").Replace("&46", "Ψ").Replace("&47", "Ω")
-
-                    line = line.Replace("&58", "ά").Replace("&59", "έ").Replace("&60", "ή")
-                    line = line.Replace("&61", "ί").Replace("&63", "ό").Replace("&64", "ύ").Replace("&65", "ώ")
 
                     ' Both quotes are included in the match, so a name cannot match a longer name
                     ' that starts with it.
@@ -561,7 +562,11 @@ Public Class EPC_Calculator
             .FormatOptions = crFormatTypeOptions1
         End With
         Me.ProgressBar1.Value = 9
-        cryRpt.Export()
+        Try
+            cryRpt.Export()
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
 
     End Sub
 

@@ -48,6 +48,31 @@ Public Class ExportTests
         Next
     End Sub
 
+    <Theory>
+    <InlineData(297, "Palodeia", "Παλόδεια")>
+    <InlineData(347, "Platanisteia", "Πλατανίστεια")>
+    <InlineData(361, "Doros", "Δωρός")>
+    Public Sub BothCertificatesNameThePlaceOfTheLocationCode(ByVal location As Integer, ByVal english As String, ByVal greek As String)
+        Dim reports = Export(ProjectFiles.Write(location:=location))
+        Assert.Contains("Parameter Municipality: " & english & vbLf, reports(0))
+        Assert.Contains("Parameter Municipality: " & greek & vbLf, reports(1))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedGreekExportIsShownAndTheExportFinishes()
+        Dim nct = ProjectFiles.Write()
+        IO.Directory.CreateDirectory(nct.Replace(".nct", "_epc[epc_g].pdf"))
+        Using form = Program.Start()
+            Program.Open(form, nct)
+            Dim messages = Program.Click(form.ExportReportButton)
+            Assert.Equal(2, messages.Count)
+            Assert.StartsWith("System.UnauthorizedAccessException", messages(0))
+            Assert.Equal("Finish", messages(1))
+            Assert.False(form.ProgressBar1.Visible)
+        End Using
+        Assert.StartsWith("Layout: EPC_EN_CrystalReport1.rpt", IO.File.ReadAllText(nct.Replace(".nct", "_epc[epc].pdf")))
+    End Sub
+
     <Fact>
     Public Sub CachedComponentsCreateANewReportOfTheirOwnLayoutSitedLikeThem()
         Using container As New ComponentModel.Container()
