@@ -39,7 +39,7 @@ Public Class EPC_Calculator
                 ' its fuel factor, plus cooling, auxiliary and lighting times a fixed 2.7. For
                 ' example, heating 83.33, hot water 10 × 1.1, and 5 + 2 + 8 at 2.7 give 83.33 + 11
                 ' + 40.5 = 134.83.
-                Me.kWhActualTextBox.Text = Format(vlue + double.Parse(Me.AHotWaterTextBox.Text) * findHotwaterSource + (double.Parse(Me.ACoolingTextBox.Text) + double.Parse(Me.AAuxiliaryTextBox.Text) + double.Parse(Me.ALightingTextBox.Text)) * 2.7, "0.00")
+                Me.kWhActualTextBox.Text = Format(vlue + Double.Parse(Me.AHotWaterTextBox.Text) * findHotwaterSource + (Double.Parse(Me.ACoolingTextBox.Text) + Double.Parse(Me.AAuxiliaryTextBox.Text) + Double.Parse(Me.ALightingTextBox.Text)) * 2.7, "0.00")
                 ' getSES also rewrites kWhActualTextBox, taking column 4 × 2.7 off the value just
                 ' written. This call must stay after that line and before the ratio below, or the
                 ' rating uses the unreduced figure.
@@ -47,12 +47,12 @@ Public Class EPC_Calculator
                 ' "false" means the result file could not be read or had no kWh/m2 line.
                 ' SESTextBox then keeps whatever text it already held.
                 If SES <> "false" Then
-                    Me.SESTextBox.Text = Format(double.Parse(SES), "0.00")
+                    Me.SESTextBox.Text = Format(Double.Parse(SES), "0.00")
                 End If
                 ' Rating ratio is actual over reference, using the value already reduced by
                 ' getSES. For example, 80 / 100 = 0.8 gives "B". A reference of zero gives
                 ' Infinity or NaN, and both fall through to "G".
-                Dim Value As Double = double.Parse(Me.kWhActualTextBox.Text) / double.Parse(Me.kWhRefTextBox.Text)
+                Dim Value As Double = Double.Parse(Me.kWhActualTextBox.Text) / Double.Parse(Me.kWhRefTextBox.Text)
                 ' The lower band is strict, so exactly 0.51 rates "B+". Every later upper bound is
                 ' inclusive, so exactly 1.0 rates "B".
                 If Value < 0.51 Then
@@ -81,7 +81,7 @@ Public Class EPC_Calculator
 
                 ' getSES wrote an unformatted double into this box, so it is formatted to two
                 ' decimals again here.
-                Me.kWhActualTextBox.Text = Format(double.Parse(Me.kWhActualTextBox.Text), "0.00")
+                Me.kWhActualTextBox.Text = Format(Double.Parse(Me.kWhActualTextBox.Text), "0.00")
 
             Catch ex As Exception
                 MsgBox("Please Save and Close iSbemcy", MsgBoxStyle.Critical, Nothing)
@@ -127,7 +127,7 @@ Public Class EPC_Calculator
         con.Close()
         ' CInt rounds half to even. So the stated total is the sum of the two rounded parts, and
         ' it can differ by one from the rounded true sum.
-        Me.NotesTextBox.Text = "The total annual consumption of primary energy in the building is:" + (CInt(double.Parse(kWhActualTextBox.Text)) + CInt(double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "The energy consumption of conventional energy sources is: " + CInt(double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "and RES is:" + CInt(double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr"
+        Me.NotesTextBox.Text = "The total annual consumption of primary energy in the building is:" + (CInt(Double.Parse(kWhActualTextBox.Text)) + CInt(Double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "The energy consumption of conventional energy sources is: " + CInt(Double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "and RES is:" + CInt(Double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr"
         ' Export becomes available only after a complete load, because both reports parse these
         ' text boxes.
         ExportReportButton.Enabled = True
@@ -186,14 +186,14 @@ Public Class EPC_Calculator
                         Dim localsum2 As Double = 0
                         ' This relies on the file layout. AREA is the first line after the name,
                         ' and KWH/M2-HEAT is the seventh. A line in another form makes
-                        ' double.Parse throw.
-                        localsum = double.Parse(sr.ReadLine().Replace("=", "").Replace("AREA", "").Trim)
+                        ' Double.Parse throw.
+                        localsum = Double.Parse(sr.ReadLine().Replace("=", "").Replace("AREA", "").Trim)
                         sr.ReadLine()
                         sr.ReadLine()
                         sr.ReadLine()
                         sr.ReadLine()
                         sr.ReadLine()
-                        Dim localKwh = double.Parse(sr.ReadLine().Replace("=", "").Replace("KWH/M2-HEAT", "").Trim)
+                        Dim localKwh = Double.Parse(sr.ReadLine().Replace("=", "").Replace("KWH/M2-HEAT", "").Trim)
                         Dim Ton = fuel.source(reader.Item(2))
                         localsum2 = localKwh * Ton
                         ' Only the first block for each system is counted, even if the name
@@ -245,10 +245,10 @@ Public Class EPC_Calculator
                     Dim line As String
                     line = sr.ReadLine()
                     If line.Contains("kWh/m2") Then
-                        Me.kWhActualTextBox.Text = double.Parse(Me.kWhActualTextBox.Text) - double.Parse(line.Split(","c)(4).Trim()) * 2.7
+                        Me.kWhActualTextBox.Text = Double.Parse(Me.kWhActualTextBox.Text) - Double.Parse(line.Split(","c)(4).Trim()) * 2.7
                         ' Renewable share is column 7 / 3.6 plus column 4 × 2.7. For example, 36 /
                         ' 3.6 + 5 × 2.7 = 10 + 13.5 = 23.5.
-                        Return double.Parse(line.Split(","c)(7).Trim()) / 3.6 + double.Parse(line.Split(","c)(4).Trim()) * 2.7
+                        Return Double.Parse(line.Split(","c)(7).Trim()) / 3.6 + Double.Parse(line.Split(","c)(4).Trim()) * 2.7
                     End If
                 End While
             End Using
@@ -434,12 +434,12 @@ Public Class EPC_Calculator
         ' The CO2 marker moves down 43 units per kgCO2/m²/yr from 6720, and the value label sits
         ' 700 below it. For example, 50 gives 8870 and 9570. Above 120, both are placed at fixed
         ' positions.
-        If double.Parse(kgActualTextBox.Text) > 120 Then
+        If Double.Parse(kgActualTextBox.Text) > 120 Then
             cryRpt.Section3.ReportObjects("COPicture").Top = 11380
             cryRpt.Section3.ReportObjects("Covalue").Top = 12080
         Else
-            cryRpt.Section3.ReportObjects("COPicture").Top = 6720 + double.Parse(kgActualTextBox.Text) * 43
-            cryRpt.Section3.ReportObjects("Covalue").Top = 7420 + double.Parse(kgActualTextBox.Text) * 43
+            cryRpt.Section3.ReportObjects("COPicture").Top = 6720 + Double.Parse(kgActualTextBox.Text) * 43
+            cryRpt.Section3.ReportObjects("Covalue").Top = 7420 + Double.Parse(kgActualTextBox.Text) * 43
         End If
         Me.ProgressBar1.Value = 2
         cryRpt.SetParameterValue("ProjectNameAndAddress", ProjectNameTextBox.Text)
@@ -461,10 +461,10 @@ Public Class EPC_Calculator
         cryRpt.SetParameterValue("PLOT", PlotTextBox.Text)
 
         cryRpt.SetParameterValue("Covalue", kgActualTextBox.Text + vbCrLf + "kgCO2/m²/yr")
-        cryRpt.SetParameterValue("Pic1", double.Parse(kgEpcLabelTextBox.Text))
+        cryRpt.SetParameterValue("Pic1", Double.Parse(kgEpcLabelTextBox.Text))
         ' SES bar width is 10000 times the renewable share of actual. For example, 20 / 80 gives
         ' 2500. Zero hides the picture instead of drawing a zero-width one.
-        Dim SES_Inderict = 10000 * (double.Parse(SESTextBox.Text) / double.Parse(Me.kWhActualTextBox.Text))
+        Dim SES_Inderict = 10000 * (Double.Parse(SESTextBox.Text) / Double.Parse(Me.kWhActualTextBox.Text))
         If SES_Inderict = 0 Then
             cryRpt.Section3.ReportObjects("PictureSES").ObjectFormat.EnableSuppress = True
         Else
@@ -472,7 +472,7 @@ Public Class EPC_Calculator
             cryRpt.Section3.ReportObjects("PictureSES").Width = SES_Inderict
         End If
         Me.ProgressBar1.Value = 4
-        cryRpt.SetParameterValue("Note", "The total annual consumption of primary energy in the building is:" + (CInt(double.Parse(kWhActualTextBox.Text)) + CInt(double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "The energy consumption of conventional energy sources is: " + CInt(double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "and RES is:" + CInt(double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr")
+        cryRpt.SetParameterValue("Note", "The total annual consumption of primary energy in the building is:" + (CInt(Double.Parse(kWhActualTextBox.Text)) + CInt(Double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "The energy consumption of conventional energy sources is: " + CInt(Double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "and RES is:" + CInt(Double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr")
         cryRpt.SetParameterValue("flag", CInt(Me.kWhActualTextBox.Text))
         Dim crDiskFileDestinationOptions As New CrystalDecisions.Shared.DiskFileDestinationOptions()
         Dim crExportOptions As CrystalDecisions.Shared.ExportOptions
@@ -506,12 +506,12 @@ Public Class EPC_Calculator
         Me.ProgressBar1.Value = 6
 
         cryRpt.Section3.ReportObjects("COPicture").Top = 6720
-        If double.Parse(kgActualTextBox.Text) > 120 Then
+        If Double.Parse(kgActualTextBox.Text) > 120 Then
             cryRpt.Section3.ReportObjects("COPicture").Top = 11380
             cryRpt.Section3.ReportObjects("Covalue").Top = 12080
         Else
-            cryRpt.Section3.ReportObjects("COPicture").Top = 6720 + double.Parse(kgActualTextBox.Text) * 43
-            cryRpt.Section3.ReportObjects("Covalue").Top = 7420 + double.Parse(kgActualTextBox.Text) * 43
+            cryRpt.Section3.ReportObjects("COPicture").Top = 6720 + Double.Parse(kgActualTextBox.Text) * 43
+            cryRpt.Section3.ReportObjects("Covalue").Top = 7420 + Double.Parse(kgActualTextBox.Text) * 43
         End If
 
         ' Unlike the English report, this parameter holds the project name followed by the
@@ -535,9 +535,9 @@ Public Class EPC_Calculator
         cryRpt.SetParameterValue("PLOT", PlotTextBox.Text)
 
         cryRpt.SetParameterValue("Covalue", kgActualTextBox.Text + vbCrLf + "kgCO2/m²/yr")
-        cryRpt.SetParameterValue("Pic1", double.Parse(kgEpcLabelTextBox.Text))
+        cryRpt.SetParameterValue("Pic1", Double.Parse(kgEpcLabelTextBox.Text))
 
-        Dim SES_Inderict = 10000 * (double.Parse(SESTextBox.Text) / double.Parse(Me.kWhActualTextBox.Text))
+        Dim SES_Inderict = 10000 * (Double.Parse(SESTextBox.Text) / Double.Parse(Me.kWhActualTextBox.Text))
         If SES_Inderict = 0 Then
             cryRpt.Section3.ReportObjects("PictureSES").ObjectFormat.EnableSuppress = True
         Else
@@ -545,7 +545,7 @@ Public Class EPC_Calculator
             cryRpt.Section3.ReportObjects("PictureSES").Width = SES_Inderict
         End If
         Me.ProgressBar1.Value = 8
-        cryRpt.SetParameterValue("Note", "Η συνολική ετήσια κατανάλωση πρωτογενούς ενέργειασ στο κτίριο είναι:" + (CInt(double.Parse(kWhActualTextBox.Text)) + CInt(double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "Η κατανάλωση ενέργειας από συμβατικές πηγές είναι:" + CInt(double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "και από ΑΠΕ είναι:" + CInt(double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr")
+        cryRpt.SetParameterValue("Note", "Η συνολική ετήσια κατανάλωση πρωτογενούς ενέργειασ στο κτίριο είναι:" + (CInt(Double.Parse(kWhActualTextBox.Text)) + CInt(Double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "Η κατανάλωση ενέργειας από συμβατικές πηγές είναι:" + CInt(Double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "και από ΑΠΕ είναι:" + CInt(Double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr")
         cryRpt.SetParameterValue("flag", CInt(Me.kWhActualTextBox.Text))
         Dim crDiskFileDestinationOptions As New CrystalDecisions.Shared.DiskFileDestinationOptions()
         Dim crExportOptions As CrystalDecisions.Shared.ExportOptions
