@@ -34,12 +34,12 @@ Public Class EPC_Calculator
                 Me.BTotalTextBox.Text = reader.Item(11).ToString
 
                 Me.kWhRefTextBox.Text = reader.Item(12).ToString
-                Dim vlue = findHeatingSource()
+                Dim heating = findHeatingSource()
                 ' Actual primary energy is the area-weighted heating value, plus hot water times
                 ' its fuel factor, plus cooling, auxiliary and lighting times a fixed 2.7. For
                 ' example, heating 83.33, hot water 10 × 1.1, and 5 + 2 + 8 at 2.7 give 83.33 + 11
                 ' + 40.5 = 134.83.
-                Me.kWhActualTextBox.Text = Format(vlue + Double.Parse(Me.AHotWaterTextBox.Text) * findHotwaterSource + (Double.Parse(Me.ACoolingTextBox.Text) + Double.Parse(Me.AAuxiliaryTextBox.Text) + Double.Parse(Me.ALightingTextBox.Text)) * 2.7, "0.00")
+                Me.kWhActualTextBox.Text = Format(heating + Double.Parse(Me.AHotWaterTextBox.Text) * findHotwaterSource + (Double.Parse(Me.ACoolingTextBox.Text) + Double.Parse(Me.AAuxiliaryTextBox.Text) + Double.Parse(Me.ALightingTextBox.Text)) * 2.7, "0.00")
                 ' getSES also rewrites kWhActualTextBox, taking column 4 × 2.7 off the value just
                 ' written. This call must stay after that line and before the ratio below, or the
                 ' rating uses the unreduced figure.
@@ -52,22 +52,22 @@ Public Class EPC_Calculator
                 ' Rating ratio is actual over reference, using the value already reduced by
                 ' getSES. For example, 80 / 100 = 0.8 gives "B". A reference of zero gives
                 ' Infinity or NaN, and both fall through to "G".
-                Dim Value As Double = Double.Parse(Me.kWhActualTextBox.Text) / Double.Parse(Me.kWhRefTextBox.Text)
+                Dim ratio As Double = Double.Parse(Me.kWhActualTextBox.Text) / Double.Parse(Me.kWhRefTextBox.Text)
                 ' The lower band is strict, so exactly 0.51 rates "B+". Every later upper bound is
                 ' inclusive, so exactly 1.0 rates "B".
-                If Value < 0.51 Then
+                If ratio < 0.51 Then
                     Me.kWhEpcLabelTextBox.Text = "A"
-                ElseIf Value <= 0.75 Then
+                ElseIf ratio <= 0.75 Then
                     Me.kWhEpcLabelTextBox.Text = "B+"
-                ElseIf Value <= 1.0 Then
+                ElseIf ratio <= 1.0 Then
                     Me.kWhEpcLabelTextBox.Text = "B"
-                ElseIf Value <= 1.5 Then
+                ElseIf ratio <= 1.5 Then
                     Me.kWhEpcLabelTextBox.Text = "C"
-                ElseIf Value <= 2.0 Then
+                ElseIf ratio <= 2.0 Then
                     Me.kWhEpcLabelTextBox.Text = "D"
-                ElseIf Value <= 2.5 Then
+                ElseIf ratio <= 2.5 Then
                     Me.kWhEpcLabelTextBox.Text = "E"
-                ElseIf Value <= 3.0 Then
+                ElseIf ratio <= 3.0 Then
                     Me.kWhEpcLabelTextBox.Text = "F"
                 Else
                     Me.kWhEpcLabelTextBox.Text = "G"
@@ -77,7 +77,7 @@ Public Class EPC_Calculator
                 Me.kgActualTextBox.Text = reader.Item(14).ToString
                 ' This box holds the energy ratio from above, not a CO2 figure. Both reports read
                 ' it back as the "Pic1" parameter.
-                Me.kgEpcLabelTextBox.Text = Format(Value, "0.000")
+                Me.kgEpcLabelTextBox.Text = Format(ratio, "0.000")
 
                 ' getSES wrote an unformatted double into this box, so it is formatted to two
                 ' decimals again here.
@@ -145,14 +145,14 @@ Public Class EPC_Calculator
         selectCmd = New OleDb.OleDbCommand("Select ID, NAME,HEAT_FUEL_TYPE FROM [HVAC-SYSTEM] where ID>10", con)
         Dim reader As OleDb.OleDbDataReader
         reader = selectCmd.ExecuteReader()
-        Dim sum As Double = 0
-        Dim sum2 As Double = 0
-        Dim flag = True
+        Dim totalArea As Double = 0
+        Dim weightedSum As Double = 0
+        Dim searching = True
         While reader.Read
             ' The file is reopened for each system, so every search starts from the top.
             Using sr As New System.IO.StreamReader(sourcePathEPCInp)
-                flag = True
-                While sr.EndOfStream = False And flag
+                searching = True
+                While sr.EndOfStream = False And searching
                     Dim line As String
                     line = sr.ReadLine()
                     ' These codes are turned into Greek letters, so that names stored this way in
@@ -182,32 +182,32 @@ Public Class EPC_Calculator
                     ' Both quotes are included in the match, so a name cannot match a longer name
                     ' that starts with it.
                     If (line.Contains("""" & reader.Item(1).ToString & """")) Then
-                        Dim localsum As Double = 0
-                        Dim localsum2 As Double = 0
+                        Dim area As Double = 0
+                        Dim primaryKwh As Double = 0
                         ' This relies on the file layout. AREA is the first line after the name,
                         ' and KWH/M2-HEAT is the seventh. A line in another form makes
                         ' Double.Parse throw.
-                        localsum = Double.Parse(sr.ReadLine().Replace("=", "").Replace("AREA", "").Trim)
+                        area = Double.Parse(sr.ReadLine().Replace("=", "").Replace("AREA", "").Trim)
                         sr.ReadLine()
                         sr.ReadLine()
                         sr.ReadLine()
                         sr.ReadLine()
                         sr.ReadLine()
                         Dim localKwh = Double.Parse(sr.ReadLine().Replace("=", "").Replace("KWH/M2-HEAT", "").Trim)
-                        Dim Ton = fuel.source(reader.Item(2))
-                        localsum2 = localKwh * Ton
+                        Dim factor = fuel.source(reader.Item(2))
+                        primaryKwh = localKwh * factor
                         ' Only the first block for each system is counted, even if the name
                         ' appears again later in the file.
-                        flag = False
-                        sum = sum + localsum
-                        sum2 = sum2 + (localsum2 * localsum)
+                        searching = False
+                        totalArea = totalArea + area
+                        weightedSum = weightedSum + (primaryKwh * area)
                     End If
                 End While
                 sr.Close()
             End Using
         End While
         reader.Close()
-        Return sum2 / sum
+        Return weightedSum / totalArea
     End Function
     ''' <summary>
     ''' Uses only the first DHW generator with ID &gt; 10. With HEAT-GEN-TYPE 11 it takes the fuel
@@ -220,18 +220,18 @@ Public Class EPC_Calculator
         Dim reader As OleDb.OleDbDataReader
         reader = selectCmd.ExecuteReader()
         reader.Read()
-        Dim sum As Object = 0
-        Dim c = reader.Item(0)
-        If c = 11 Then
+        Dim factor As Object = 0
+        Dim generatorType = reader.Item(0)
+        If generatorType = 11 Then
             selectCmd = New OleDb.OleDbCommand("Select HEAT_FUEL_TYPE FROM [HVAC-SYSTEM] where ID>10", con)
             reader = selectCmd.ExecuteReader()
             reader.Read()
-            sum = fuel.source(reader.Item(0))
+            factor = fuel.source(reader.Item(0))
         Else
-            sum = fuel.source(reader.Item(1))
+            factor = fuel.source(reader.Item(1))
         End If
         reader.Close()
-        Return sum
+        Return factor
     End Function
 
     ''' <summary>
@@ -464,12 +464,12 @@ Public Class EPC_Calculator
         cryRpt.SetParameterValue("Pic1", Double.Parse(kgEpcLabelTextBox.Text))
         ' SES bar width is 10000 times the renewable share of actual. For example, 20 / 80 gives
         ' 2500. Zero hides the picture instead of drawing a zero-width one.
-        Dim SES_Inderict = 10000 * (Double.Parse(SESTextBox.Text) / Double.Parse(Me.kWhActualTextBox.Text))
-        If SES_Inderict = 0 Then
+        Dim SESWidth = 10000 * (Double.Parse(SESTextBox.Text) / Double.Parse(Me.kWhActualTextBox.Text))
+        If SESWidth = 0 Then
             cryRpt.Section3.ReportObjects("PictureSES").ObjectFormat.EnableSuppress = True
         Else
 
-            cryRpt.Section3.ReportObjects("PictureSES").Width = SES_Inderict
+            cryRpt.Section3.ReportObjects("PictureSES").Width = SESWidth
         End If
         Me.ProgressBar1.Value = 4
         cryRpt.SetParameterValue("Note", "The total annual consumption of primary energy in the building is:" + (CInt(Double.Parse(kWhActualTextBox.Text)) + CInt(Double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "The energy consumption of conventional energy sources is: " + CInt(Double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "and RES is:" + CInt(Double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr")
@@ -537,12 +537,12 @@ Public Class EPC_Calculator
         cryRpt.SetParameterValue("Covalue", kgActualTextBox.Text + vbCrLf + "kgCO2/m²/yr")
         cryRpt.SetParameterValue("Pic1", Double.Parse(kgEpcLabelTextBox.Text))
 
-        Dim SES_Inderict = 10000 * (Double.Parse(SESTextBox.Text) / Double.Parse(Me.kWhActualTextBox.Text))
-        If SES_Inderict = 0 Then
+        Dim SESWidth = 10000 * (Double.Parse(SESTextBox.Text) / Double.Parse(Me.kWhActualTextBox.Text))
+        If SESWidth = 0 Then
             cryRpt.Section3.ReportObjects("PictureSES").ObjectFormat.EnableSuppress = True
         Else
 
-            cryRpt.Section3.ReportObjects("PictureSES").Width = SES_Inderict
+            cryRpt.Section3.ReportObjects("PictureSES").Width = SESWidth
         End If
         Me.ProgressBar1.Value = 8
         cryRpt.SetParameterValue("Note", "Η συνολική ετήσια κατανάλωση πρωτογενούς ενέργειασ στο κτίριο είναι:" + (CInt(Double.Parse(kWhActualTextBox.Text)) + CInt(Double.Parse(SESTextBox.Text))).ToString + " kWh/m²/yr." + vbCrLf + "Η κατανάλωση ενέργειας από συμβατικές πηγές είναι:" + CInt(Double.Parse(kWhActualTextBox.Text)).ToString + " kWh/m²/yr" + vbCrLf + "και από ΑΠΕ είναι:" + CInt(Double.Parse(SESTextBox.Text)).ToString + " kWh/m²/yr")
