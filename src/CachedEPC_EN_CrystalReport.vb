@@ -60,7 +60,6 @@ Public Class CachedEPC_EN_CrystalReport
     ''' Always returns Nothing, because the request is not used to build a key here.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request AS CrystalDecisions.Shared.RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key AS String = Nothing
-        return key
+        return Nothing
     End Function
 End Class

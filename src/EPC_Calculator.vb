@@ -265,7 +265,7 @@ Public Class EPC_Calculator
         ' The export steps set values 1 to 10, which matches this maximum.
         Me.ProgressBar1.Maximum = 10
         If Me.NctOpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Me.SourcePathTextBox.Text = Me.NctOpenFileDialog.FileName.ToString()
+            Me.SourcePathTextBox.Text = Me.NctOpenFileDialog.FileName
             ' Replace is case-sensitive and changes every ".nct" in the path. The sibling file
             ' names are formed only from a lowercase ".nct".
             sourcePathInp = Me.SourcePathTextBox.Text.Replace(".nct", "_sim.csv")
